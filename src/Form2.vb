@@ -160,7 +160,7 @@ Public Class Form2
             TextBox1.Text = "0.06"
         End If
         If statelist.Text = "Wisconsin" Then
-            TextBox1.Text = "0.54"
+            TextBox1.Text = "0.05"
         End If
         If statelist.Text = "Wyoming" Then
             TextBox1.Text = "0.04"
