@@ -182,14 +182,17 @@ Public Class Form2
             Exit Sub
             'Else calculate tax using listed tax rate
         End If
-        If TextBox2.Text = "" Then
+        If Not IsNumeric(TextBox1.Text) Then
+            MessageBox.Show("Please generate the tax rate first.")
+            Exit Sub
+        End If
+        If Not IsNumeric(TextBox2.Text) Then
             MessageBox.Show("Please enter the price of your product(s).")
             Exit Sub
             'Else take price and tax rate and calculate tax
         End If
 
-        ' An empty or non-numeric box makes this implicit conversion throw InvalidCastException.
-        ' The text is parsed with the current culture.
+        ' Both boxes hold numbers here, as checked above. The text is parsed with the current culture.
         Dim rate As Double = TextBox1.Text
         Dim price As Double = TextBox2.Text
         ' For example, rate 0.0625 and price 20 give tax 1.25 and total 21.25.

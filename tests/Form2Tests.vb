@@ -70,8 +70,20 @@ Public Class Form2Tests
         Using form As Form2 = Shown()
             GenerateRate(form, "California")
             Assert.Equal("Please enter the price of your product(s).", MessageOf(form, "Button2"))
+            form.Controls("TextBox2").Text = "abc"
+            Assert.Equal("Please enter the price of your product(s).", MessageOf(form, "Button2"))
             Assert.Equal("", form.Controls("TextBox3").Text)
             Assert.Equal("", form.Controls("TextBox4").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NoRateGeneratedAsksForTheRateAndComputesNothing()
+        Using form As Form2 = Shown()
+            form.Controls("statelist").Text = "Texas"
+            form.Controls("TextBox2").Text = "20"
+            Assert.Equal("Please generate the tax rate first.", MessageOf(form, "Button2"))
+            Assert.Equal("", form.Controls("TextBox3").Text)
         End Using
     End Sub
 
